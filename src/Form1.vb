@@ -1,0 +1,85 @@
+Public Class Form1
+
+    Private Sub DemoPREDBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DemoPREDBindingNavigatorSaveItem.Click
+        Me.Validate()
+        ' Validate and EndEdit first push the focused control and the current row into the table.
+        ' Without them, Update misses the last edit.
+        Me.DemoPREDBindingSource.EndEdit()
+        Me.DemoPREDTableAdapter.Update(Me.DemoPREDDataSet.demoPRED)
+
+    End Sub
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.DemoPREDTableAdapter.Fill(Me.DemoPREDDataSet.demoPRED)
+
+    End Sub
+
+    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
+        Dim Original_ID As String = Original_IDToolStripTextBox.Text
+        ' "%" is the SQL LIKE wildcard. An empty box or "ALL" becomes it.
+        If Original_ID = "" Then
+            Original_ID = "%"
+        End If
+
+        Dim Type As String = TypeList.Text
+        If Type = "ALL" Then
+            Type = "%"
+        End If
+        Dim Element As String = ElementList.Text
+        If Element = "ALL" Then
+            Element = "%"
+        End If
+        Dim Family As String = FamilyList.Text
+        If Family = "ALL" Then
+            Family = "%"
+        End If
+        Dim Chromosome As String = ChromosomeList.Text
+        If Chromosome = "ALL" Then
+            Chromosome = "%"
+        End If
+        Dim Locus As String = LocusToolStripTextBox.Text
+        If Locus = "" Then
+            Locus = "%"
+        End If
+        Dim Accesion As String = AccesionToolStripTextBox.Text
+        If Accesion = "" Then
+            Accesion = "%"
+        End If
+        Dim Frequency As String = FrequencyList.Text
+        If Frequency = "ALL" Then
+            Frequency = "%"
+        End If
+        ' Display names map to the stored codes. The match is exact and case-sensitive, so any
+        ' other typed text is passed on unchanged.
+        If Frequency = "High" Then
+            Frequency = "HF"
+        End If
+        If Frequency = "Medium" Then
+            Frequency = "IF"
+        End If
+        If Frequency = "Low" Then
+            Frequency = "LF"
+        End If
+
+        Dim Gene As String = GeneToolStripTextBox.Text
+
+        If Gene = "" Then
+            Gene = "%"
+        End If
+
+        Try
+            ' ClearBeforeFill is set, so the results replace the table and unsaved changes are
+            ' lost.
+            DemoPREDTableAdapter.Find(Me.DemoPREDDataSet.demoPRED, Original_ID, Type, Element, Family, Chromosome, Locus, Accesion, Frequency, Gene)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
+        ' This also clears the table first, so unsaved changes are lost.
+        DemoPREDTableAdapter.Fill(Me.DemoPREDDataSet.demoPRED)
+
+    End Sub
+
+End Class
