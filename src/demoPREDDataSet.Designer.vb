@@ -1375,3 +1375,75 @@ Public Class demoPREDDataSet
         End Property
     End Class
 End Class
+
+Namespace demoPREDDataSetTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class demoPREDTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private Const SelectText As String = "SELECT [Original ID], Type, Element, Family, Chromosome, Locus, [Genome coordinates], [Browser link], [Browser link for PCR], Accesion, Frequency, Gene, [Gene position], Stanford, Orientation, Direction, Sequence, [Direct repeats], [Primer For], [Primer Rev], Tm, Insertion, Deletion, Reference FROM demoPRED"
+        
+        Private _clearBeforeFill As Boolean = true
+        
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        'The provider is the one the <connectionStrings> entry names, so that the same code serves any.
+        Private Function Factory() As Global.System.Data.Common.DbProviderFactory
+            Dim setting As Global.System.Configuration.ConnectionStringSettings = Global.System.Configuration.ConfigurationManager.ConnectionStrings("PRED_demo_.My.MySettings.demoPREDConnectionString")
+            Return Global.System.Data.Common.DbProviderFactories.GetFactory(setting.ProviderName)
+        End Function
+        
+        Private Function CreateAdapter(ByVal factory As Global.System.Data.Common.DbProviderFactory, ByVal commandText As String) As Global.System.Data.Common.DbDataAdapter
+            Dim connection As Global.System.Data.Common.DbConnection = factory.CreateConnection
+            connection.ConnectionString = Global.PRED_demo_.My.MySettings.Default.demoPREDConnectionString
+            Dim adapter As Global.System.Data.Common.DbDataAdapter = factory.CreateDataAdapter
+            adapter.SelectCommand = connection.CreateCommand
+            adapter.SelectCommand.CommandText = commandText
+            Return adapter
+        End Function
+        
+        Private Function FillFrom(ByVal adapter As Global.System.Data.Common.DbDataAdapter, ByVal dataTable As demoPREDDataSet.demoPREDDataTable) As Integer
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Return adapter.Fill(dataTable)
+        End Function
+        
+        Public Overridable Function Fill(ByVal dataTable As demoPREDDataSet.demoPREDDataTable) As Integer
+            Return Me.FillFrom(Me.CreateAdapter(Me.Factory, SelectText), dataTable)
+        End Function
+        
+        Public Overridable Function Find(ByVal dataTable As demoPREDDataSet.demoPREDDataTable, ByVal Original_ID As String, ByVal Type As String, ByVal Element As String, ByVal Family As String, ByVal Chromosome As String, ByVal Locus As String, ByVal Accesion As String, ByVal Frequency As String, ByVal Gene As String) As Integer
+            Dim adapter As Global.System.Data.Common.DbDataAdapter = Me.CreateAdapter(Me.Factory, SelectText & " WHERE [Original ID] LIKE ? AND Type LIKE ? AND Element LIKE ? AND Family LIKE ? AND Chromosome LIKE ? AND Locus LIKE ? AND Accesion LIKE ? AND Frequency LIKE ? AND Gene LIKE ?")
+            For Each value As String In New String() {Original_ID, Type, Element, Family, Chromosome, Locus, Accesion, Frequency, Gene}
+                Dim parameter As Global.System.Data.Common.DbParameter = adapter.SelectCommand.CreateParameter
+                parameter.Value = value
+                adapter.SelectCommand.Parameters.Add(parameter)
+            Next
+            Return Me.FillFrom(adapter, dataTable)
+        End Function
+        
+        'The command builder writes the INSERT, UPDATE and DELETE commands, keyed by [Original ID].
+        Public Overridable Function Update(ByVal dataTable As demoPREDDataSet.demoPREDDataTable) As Integer
+            Dim factory As Global.System.Data.Common.DbProviderFactory = Me.Factory
+            Dim builder As Global.System.Data.Common.DbCommandBuilder = factory.CreateCommandBuilder
+            builder.QuotePrefix = "["
+            builder.QuoteSuffix = "]"
+            builder.ConflictOption = Global.System.Data.ConflictOption.OverwriteChanges
+            builder.DataAdapter = Me.CreateAdapter(factory, SelectText)
+            Return builder.DataAdapter.Update(dataTable)
+        End Function
+    End Class
+End Namespace
