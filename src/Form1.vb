@@ -10,6 +10,10 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono's grid shows no rows after a fill while it has its new-row line; Windows is unaffected.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then
+            Me.DemoPREDDataGridView.AllowUserToAddRows = False
+        End If
         Me.DemoPREDTableAdapter.Fill(Me.DemoPREDDataSet.demoPRED)
 
     End Sub
