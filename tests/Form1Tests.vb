@@ -1,0 +1,74 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+' Each test starts Form1 as the program does, on a fresh SQLite file made from src/demoPRED.sql.
+Public Class Form1Tests
+    Implements IDisposable
+
+    Private ReadOnly folder As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.IO.Path.GetRandomFileName())
+    Private ReadOnly form As New Form1
+
+    Public Sub New()
+        System.IO.Directory.CreateDirectory(folder)
+        AppDomain.CurrentDomain.SetData("DataDirectory", folder)
+        ' Mono's settings reader takes the test host's config, not stubs/App.config: hand its string on.
+        My.Settings("demoPREDConnectionString") = Configuration.ConfigurationManager.ConnectionStrings("PRED_demo_.My.MySettings.demoPREDConnectionString").ConnectionString
+        Execute(System.IO.File.ReadAllText("demoPRED.sql"))
+        Execute("INSERT INTO demoPRED ([Original ID], Type, Element, Family, Chromosome, Locus, Accesion, Frequency, Gene, Tm) VALUES " &
+                "('AL1001', 'SINE', 'Alu', 'Ya5', 'Chr1', '1p36', 'AC0001', 'HF', 'GENEA', 60.5), " &
+                "('AL1002', 'SINE', 'Alu', 'Yb8', 'Chr2', '2q11', 'AC0002', 'IF', 'GENEB', 58), " &
+                "('BX2003', 'SINE', 'Alu', 'Ya5a2', 'Chr3', '3p21', 'AC0003', 'LF', 'GENEC', 61), " &
+                "('AL1004', 'SINE', 'Alu', 'Ya5', 'Chr2', '2p13', 'AC0004', 'HF', 'GENED', 59)")
+        form.Show()
+        Application.DoEvents()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        form.Dispose()
+        System.IO.Directory.Delete(folder, True)
+    End Sub
+
+    Private Function Connect() As System.Data.Common.DbConnection
+        Dim connection = System.Data.Common.DbProviderFactories.GetFactory("Mono.Data.Sqlite").CreateConnection()
+        connection.ConnectionString = "Data Source=" & System.IO.Path.Combine(folder, "demoPRED.db")
+        connection.Open()
+        Return connection
+    End Function
+
+    Private Sub Execute(sql As String)
+        Using connection = Connect(), command = connection.CreateCommand()
+            command.CommandText = sql
+            command.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    ' The rows of the database file itself, one "column=value;..." line each, in key order.
+    Private Function Stored(columns As String) As String()
+        Dim rows As New List(Of String)
+        Using connection = Connect(), command = connection.CreateCommand()
+            command.CommandText = "SELECT " & columns & " FROM demoPRED ORDER BY [Original ID]"
+            Using reader = command.ExecuteReader()
+                While reader.Read()
+                    Dim values As New List(Of String)
+                    For i = 0 To reader.FieldCount - 1
+                        values.Add(If(reader.IsDBNull(i), "NULL", String.Format(Globalization.CultureInfo.InvariantCulture, "{0}", reader.GetValue(i))))
+                    Next
+                    rows.Add(String.Join(";", values))
+                End While
+            End Using
+        End Using
+        Return rows.ToArray()
+    End Function
+
+    Private Function GridIds() As String()
+        Return form.DemoPREDDataGridView.Rows.Cast(Of DataGridViewRow)().Select(Function(row) CStr(row.Cells(0).Value)).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub LoadShowsTheRecordsInTheGridAndTheFirstInTheDetails()
+        Assert.Equal({"AL1001", "AL1002", "BX2003", "AL1004"}, GridIds())
+        Assert.Equal("AL1001", form.Original_IDTextBox.Text)
+        Assert.Equal("Ya5", form.FamilyTextBox.Text)
+        Assert.Equal("of 4", form.BindingNavigatorCountItem.Text)
+    End Sub
+
+End Class
