@@ -534,6 +534,7 @@ Partial Class Form1
         '
         Me.Original_IDToolStripTextBox.Name = "Original_IDToolStripTextBox"
         Me.Original_IDToolStripTextBox.Size = New System.Drawing.Size(100, 25)
+        Me.Original_IDToolStripTextBox.TextBox.MinimumSize = New System.Drawing.Size(Me.Original_IDToolStripTextBox.Width, 0) 'else Mono lays it out 0 pixels wide
         '
         'LocusToolStripLabel
         '
@@ -545,6 +546,7 @@ Partial Class Form1
         '
         Me.LocusToolStripTextBox.Name = "LocusToolStripTextBox"
         Me.LocusToolStripTextBox.Size = New System.Drawing.Size(100, 25)
+        Me.LocusToolStripTextBox.TextBox.MinimumSize = New System.Drawing.Size(Me.LocusToolStripTextBox.Width, 0) 'else Mono lays it out 0 pixels wide
         '
         'AccesionToolStripLabel
         '
@@ -556,6 +558,7 @@ Partial Class Form1
         '
         Me.AccesionToolStripTextBox.Name = "AccesionToolStripTextBox"
         Me.AccesionToolStripTextBox.Size = New System.Drawing.Size(100, 25)
+        Me.AccesionToolStripTextBox.TextBox.MinimumSize = New System.Drawing.Size(Me.AccesionToolStripTextBox.Width, 0) 'else Mono lays it out 0 pixels wide
         '
         'GeneToolStripLabel
         '
@@ -567,6 +570,7 @@ Partial Class Form1
         '
         Me.GeneToolStripTextBox.Name = "GeneToolStripTextBox"
         Me.GeneToolStripTextBox.Size = New System.Drawing.Size(100, 25)
+        Me.GeneToolStripTextBox.TextBox.MinimumSize = New System.Drawing.Size(Me.GeneToolStripTextBox.Width, 0) 'else Mono lays it out 0 pixels wide
         '
         'ToolStripLabel5
         '

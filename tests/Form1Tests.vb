@@ -71,4 +71,53 @@ Public Class Form1Tests
         Assert.Equal("of 4", form.BindingNavigatorCountItem.Text)
     End Sub
 
+    Private Function FindIds(originalId As String, family As String, chromosome As String, frequency As String, gene As String) As String()
+        form.Original_IDToolStripTextBox.Text = originalId
+        form.FamilyList.Text = family
+        form.ChromosomeList.Text = chromosome
+        form.FrequencyList.Text = frequency
+        form.GeneToolStripTextBox.Text = gene
+        form.ToolStripButton1.PerformClick()
+        Return GridIds()
+    End Function
+
+    <Fact>
+    Public Sub FindNarrowsByTheListsAndBoxesTogether()
+        Assert.Equal({"AL1001", "AL1002", "BX2003", "AL1004"}, FindIds("", "ALL", "ALL", "ALL", ""))
+        Assert.Equal({"AL1004"}, FindIds("", "Ya5", "Chr2", "ALL", ""))
+        Assert.Equal("AL1004", form.Original_IDTextBox.Text)
+        Assert.Equal({"AL1001", "AL1002", "AL1004"}, FindIds("AL%", "ALL", "ALL", "ALL", ""))
+        Assert.Equal({"BX2003"}, FindIds("", "ALL", "ALL", "ALL", "GENEC"))
+        Assert.Equal({"AL1001", "AL1004"}, FindIds("", "ALL", "ALL", "High", ""))
+        Assert.Equal({"AL1002"}, FindIds("", "ALL", "ALL", "Medium", ""))
+        Assert.Equal({"BX2003"}, FindIds("", "ALL", "ALL", "Low", ""))
+        Assert.Equal({"AL1001", "AL1004"}, FindIds("", "ALL", "ALL", "HF", ""))
+    End Sub
+
+    <Fact>
+    Public Sub ShowAllBringsEveryRecordBackAfterAFind()
+        FindIds("BX%", "ALL", "ALL", "ALL", "")
+        form.ToolStripButton2.PerformClick()
+        Assert.Equal({"AL1001", "AL1002", "BX2003", "AL1004"}, GridIds())
+        Assert.Equal("of 4", form.BindingNavigatorCountItem.Text)
+    End Sub
+
+    <Fact>
+    Public Sub FindShowsADatabaseErrorInAMessageBox()
+        Execute("DROP TABLE demoPRED")
+        Dim shown As Boolean = False
+        Dim closer As New Timer With {.Interval = 200}
+        AddHandler closer.Tick, Sub()
+                                    Dim box = Application.OpenForms.Cast(Of Form)().Last()
+                                    If box IsNot form Then
+                                        shown = True
+                                        box.Close()
+                                    End If
+                                End Sub
+        closer.Start()
+        form.ToolStripButton1.PerformClick()
+        closer.Dispose()
+        Assert.True(shown)
+    End Sub
+
 End Class
