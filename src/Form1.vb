@@ -1,21 +1,41 @@
 Public Class Form1
 
+    ' Mono's WinForms differs from Windows in a few places that stop a job; those are mended under it only.
+    Private Shared ReadOnly OnMono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
+
     Private Sub DemoPREDBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DemoPREDBindingNavigatorSaveItem.Click
         Me.Validate()
-        ' Validate and EndEdit first push the focused control and the current row into the table.
-        ' Without them, Update misses the last edit.
+        ' Mono's Validate is a stub, so the focused control's bindings are written here as well.
+        If OnMono AndAlso Me.ActiveControl IsNot Nothing Then
+            For Each binding As Binding In Me.ActiveControl.DataBindings
+                binding.WriteValue()
+            Next
+        End If
+        ' Validate (with WriteValue) and EndEdit first push the focused control and the current row
+        ' into the table. Without them, Update misses the last edit.
         Me.DemoPREDBindingSource.EndEdit()
         Me.DemoPREDTableAdapter.Update(Me.DemoPREDDataSet.demoPRED)
 
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Mono's grid shows no rows after a fill while it has its new-row line; Windows is unaffected.
-        If Type.GetType("Mono.Runtime") IsNot Nothing Then
+        ' Mono's grid shows no rows after a fill while it has its new-row line, and Mono cannot parse
+        ' an empty box into a number column (Windows stores NULL), so the focus stayed trapped in it.
+        If OnMono Then
             Me.DemoPREDDataGridView.AllowUserToAddRows = False
+            For Each box As TextBox In New TextBox() {Gene_positionTextBox, TmTextBox, InsertionTextBox, DeletionTextBox}
+                AddHandler box.DataBindings(0).Parse, Sub(s, ev) If "".Equals(ev.Value) Then ev.Value = DBNull.Value
+            Next
         End If
         Me.DemoPREDTableAdapter.Fill(Me.DemoPREDDataSet.demoPRED)
 
+    End Sub
+
+    Private Sub DemoPREDBindingSource_ListChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles DemoPREDBindingSource.ListChanged
+        ' Mono's BindingSource.AddNew stays on the old record; on Windows it moves to the new one.
+        If OnMono AndAlso e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.DemoPREDBindingSource(e.NewIndex), DataRowView).IsNew Then
+            Me.DemoPREDBindingSource.Position = e.NewIndex
+        End If
     End Sub
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click

@@ -120,4 +120,37 @@ Public Class Form1Tests
         Assert.True(shown)
     End Sub
 
+    ' As a user does: the box gets the focus, then its text.
+    Private Sub Fill(box As TextBox, text As String)
+        form.ActiveControl = box
+        box.Text = text
+    End Sub
+
+    <Fact>
+    Public Sub AddedRecordIsStoredWithNumbersAsNumbersAndEmptyBoxesAsNull()
+        form.BindingNavigatorAddNewItem.PerformClick()
+        Fill(form.Original_IDTextBox, "CX3005")
+        Fill(form.Gene_positionTextBox, "")
+        Fill(form.FamilyTextBox, "Yb8")
+        Fill(form.TmTextBox, "62.5")
+        form.DemoPREDBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal({"AL1001;Ya5;real;60.5;NULL", "AL1002;Yb8;real;58;NULL", "AL1004;Ya5;real;59;NULL", "BX2003;Ya5a2;real;61;NULL", "CX3005;Yb8;real;62.5;NULL"},
+                     Stored("[Original ID], Family, typeof(Tm), Tm, [Gene position]"))
+    End Sub
+
+    <Fact>
+    Public Sub EditStillInTheFocusedBoxIsStored()
+        Fill(form.LocusTextBox, "1p35")
+        form.DemoPREDBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal({"AL1001;1p35", "AL1002;2q11", "AL1004;2p13", "BX2003;3p21"}, Stored("[Original ID], Locus"))
+    End Sub
+
+    <Fact>
+    Public Sub DeletedRecordIsGoneFromTheDatabase()
+        form.BindingNavigatorMoveNextItem.PerformClick()
+        form.BindingNavigatorDeleteItem.PerformClick()
+        form.DemoPREDBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal({"AL1001", "AL1004", "BX2003"}, Stored("[Original ID]"))
+    End Sub
+
 End Class
