@@ -71,6 +71,16 @@ Public Class Form1Tests
         Assert.Equal("of 4", form.BindingNavigatorCountItem.Text)
     End Sub
 
+    <Fact>
+    Public Sub NavigatorMovesTheDetailsAndTheGridTogether()
+        form.BindingNavigatorMoveLastItem.PerformClick()
+        Assert.Equal({"AL1004", "4", "AL1004"}, {form.Original_IDTextBox.Text, form.BindingNavigatorPositionItem.Text, CStr(form.DemoPREDDataGridView.CurrentRow.Cells(0).Value)})
+        form.BindingNavigatorMovePreviousItem.PerformClick()
+        Assert.Equal({"BX2003", "3", "BX2003"}, {form.Original_IDTextBox.Text, form.BindingNavigatorPositionItem.Text, CStr(form.DemoPREDDataGridView.CurrentRow.Cells(0).Value)})
+        form.BindingNavigatorMoveFirstItem.PerformClick()
+        Assert.Equal({"AL1001", "1", "AL1001"}, {form.Original_IDTextBox.Text, form.BindingNavigatorPositionItem.Text, CStr(form.DemoPREDDataGridView.CurrentRow.Cells(0).Value)})
+    End Sub
+
     Private Function FindIds(originalId As String, family As String, chromosome As String, frequency As String, gene As String) As String()
         form.Original_IDToolStripTextBox.Text = originalId
         form.FamilyList.Text = family
