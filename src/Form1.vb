@@ -32,8 +32,9 @@ Public Class Form1
     End Sub
 
     Private Sub DemoPREDBindingSource_ListChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles DemoPREDBindingSource.ListChanged
-        ' Mono's BindingSource.AddNew stays on the old record; on Windows it moves to the new one.
-        If OnMono AndAlso e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.DemoPREDBindingSource(e.NewIndex), DataRowView).IsNew Then
+        ' Under Mono, Add new stays on the old record and Delete moves past the next one, away from
+        ' the grid; on Windows the new record, or the one after the deleted one, becomes current.
+        If OnMono AndAlso (e.ListChangedType = System.ComponentModel.ListChangedType.ItemDeleted OrElse e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.DemoPREDBindingSource(e.NewIndex), DataRowView).IsNew) Then
             Me.DemoPREDBindingSource.Position = e.NewIndex
         End If
     End Sub

@@ -159,6 +159,7 @@ Public Class Form1Tests
     Public Sub DeletedRecordIsGoneFromTheDatabase()
         form.BindingNavigatorMoveNextItem.PerformClick()
         form.BindingNavigatorDeleteItem.PerformClick()
+        Assert.Equal({"BX2003", "BX2003"}, {form.Original_IDTextBox.Text, CStr(form.DemoPREDDataGridView.CurrentRow.Cells(0).Value)})
         form.DemoPREDBindingNavigatorSaveItem.PerformClick()
         Assert.Equal({"AL1001", "AL1004", "BX2003"}, Stored("[Original ID]"))
     End Sub
