@@ -37,6 +37,12 @@ Public Class Form1
         If OnMono AndAlso (e.ListChangedType = System.ComponentModel.ListChangedType.ItemDeleted OrElse e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.DemoPREDBindingSource(e.NewIndex), DataRowView).IsNew) Then
             Me.DemoPREDBindingSource.Position = e.NewIndex
         End If
+        ' With no record left, Mono keeps the last one's values in the detail boxes; Windows empties them.
+        If OnMono AndAlso Me.DemoPREDBindingSource.Count = 0 Then
+            For Each binding As Binding In Me.DemoPREDBindingSource.CurrencyManager.Bindings
+                binding.Control.Text = ""
+            Next
+        End If
     End Sub
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click

@@ -102,6 +102,8 @@ Public Class Form1Tests
         Assert.Equal({"AL1002"}, FindIds("", "ALL", "ALL", "Medium", ""))
         Assert.Equal({"BX2003"}, FindIds("", "ALL", "ALL", "Low", ""))
         Assert.Equal({"AL1001", "AL1004"}, FindIds("", "ALL", "ALL", "HF", ""))
+        Assert.Empty(FindIds("ZZ%", "ALL", "ALL", "ALL", ""))
+        Assert.Equal("", form.FamilyTextBox.Text)
     End Sub
 
     <Fact>
