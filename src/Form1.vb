@@ -45,6 +45,14 @@ Public Class Form1
         End If
     End Sub
 
+    Private Sub BindingNavigatorPositionItem_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BindingNavigatorPositionItem.KeyDown
+        ' Mono's BindingNavigator ignores a position typed in its box; Windows moves there on Enter.
+        Dim position As Integer
+        If OnMono AndAlso e.KeyCode = Keys.Enter AndAlso Integer.TryParse(BindingNavigatorPositionItem.Text, position) Then
+            Me.DemoPREDBindingSource.Position = position - 1
+        End If
+    End Sub
+
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         Dim Original_ID As String = Original_IDToolStripTextBox.Text
         ' "%" is the SQL LIKE wildcard. An empty box or "ALL" becomes it.

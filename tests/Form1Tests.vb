@@ -79,6 +79,9 @@ Public Class Form1Tests
         Assert.Equal({"BX2003", "3", "BX2003"}, {form.Original_IDTextBox.Text, form.BindingNavigatorPositionItem.Text, CStr(form.DemoPREDDataGridView.CurrentRow.Cells(0).Value)})
         form.BindingNavigatorMoveFirstItem.PerformClick()
         Assert.Equal({"AL1001", "1", "AL1001"}, {form.Original_IDTextBox.Text, form.BindingNavigatorPositionItem.Text, CStr(form.DemoPREDDataGridView.CurrentRow.Cells(0).Value)})
+        form.BindingNavigatorPositionItem.Text = "2"
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.BindingNavigatorPositionItem.TextBox, {New KeyEventArgs(Keys.Enter)})
+        Assert.Equal({"AL1002", "2", "AL1002"}, {form.Original_IDTextBox.Text, form.BindingNavigatorPositionItem.Text, CStr(form.DemoPREDDataGridView.CurrentRow.Cells(0).Value)})
     End Sub
 
     Private Function FindIds(originalId As String, family As String, chromosome As String, frequency As String, gene As String) As String()
