@@ -20,7 +20,7 @@ Public Class Form1
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Mono's grid shows no rows after a fill while it has its new-row line, and Mono cannot parse
-        ' an empty box into a number column (Windows stores NULL), so the focus stayed trapped in it.
+        ' an empty box into a number column (Windows stores NULL), so the focus would stay trapped in it.
         If OnMono Then
             Me.DemoPREDDataGridView.AllowUserToAddRows = False
             For Each box As TextBox In New TextBox() {Gene_positionTextBox, TmTextBox, InsertionTextBox, DeletionTextBox}
