@@ -13,11 +13,12 @@ Public Class Form1Tests
         ' Mono's settings reader takes the test host's config, not stubs/App.config: hand its string on.
         My.Settings("demoPREDConnectionString") = Configuration.ConfigurationManager.ConnectionStrings("PRED_demo_.My.MySettings.demoPREDConnectionString").ConnectionString
         Execute(System.IO.File.ReadAllText("demoPRED.sql"))
-        Execute("INSERT INTO demoPRED ([Original ID], Type, Element, Family, Chromosome, Locus, Accesion, Frequency, Gene, Tm) VALUES " &
-                "('AL1001', 'SINE', 'Alu', 'Ya5', 'Chr1', '1p36', 'AC0001', 'HF', 'GENEA', 60.5), " &
-                "('AL1002', 'SINE', 'Alu', 'Yb8', 'Chr2', '2q11', 'AC0002', 'IF', 'GENEB', 58), " &
-                "('BX2003', 'SINE', 'Alu', 'Ya5a2', 'Chr3', '3p21', 'AC0003', 'LF', 'GENEC', 61), " &
-                "('AL1004', 'SINE', 'Alu', 'Ya5', 'Chr2', '2p13', 'AC0004', 'HF', 'GENED', 59)")
+        For Each record As Object() In {New Object() {"AL1001", "SINE", "Alu", "Ya5", "Chr1", "1p36", "AC0001", "HF", "GENEA", 60.5},
+                                        New Object() {"AL1002", "SINE", "Alu", "Yb8", "Chr2", "2q11", "AC0002", "IF", "GENEB", 58},
+                                        New Object() {"BX2003", "SINE", "Alu", "Ya5a2", "Chr3", "3p21", "AC0003", "LF", "GENEC", 61},
+                                        New Object() {"AL1004", "SINE", "Alu", "Ya5", "Chr2", "2p13", "AC0004", "HF", "GENED", 59}}
+            Execute("INSERT INTO demoPRED ([Original ID], Type, Element, Family, Chromosome, Locus, Accesion, Frequency, Gene, Tm) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?)", record)
+        Next
         form.Show()
         Application.DoEvents()
     End Sub
@@ -34,14 +35,19 @@ Public Class Form1Tests
         Return connection
     End Function
 
-    Private Sub Execute(sql As String)
+    Private Sub Execute(sql As String, ParamArray values As Object())
         Using connection = Connect(), command = connection.CreateCommand()
             command.CommandText = sql
+            For Each value In values
+                Dim parameter = command.CreateParameter()
+                parameter.Value = value
+                command.Parameters.Add(parameter)
+            Next
             command.ExecuteNonQuery()
         End Using
     End Sub
 
-    ' The rows of the database file itself, one "column=value;..." line each, in key order.
+    ' The rows of the database file itself, in key order, each as its values joined by ";".
     Private Function Stored(columns As String) As String()
         Dim rows As New List(Of String)
         Using connection = Connect(), command = connection.CreateCommand()
