@@ -77,17 +77,22 @@ Public Class Form1Tests
         Assert.Equal("of 4", form.BindingNavigatorCountItem.Text)
     End Sub
 
+    ' The current record as the details, the navigator's position and the grid show it.
+    Private Function Current() As String()
+        Return {form.Original_IDTextBox.Text, form.BindingNavigatorPositionItem.Text, CStr(form.DemoPREDDataGridView.CurrentRow.Cells(0).Value)}
+    End Function
+
     <Fact>
     Public Sub NavigatorMovesTheDetailsAndTheGridTogether()
         form.BindingNavigatorMoveLastItem.PerformClick()
-        Assert.Equal({"AL1004", "4", "AL1004"}, {form.Original_IDTextBox.Text, form.BindingNavigatorPositionItem.Text, CStr(form.DemoPREDDataGridView.CurrentRow.Cells(0).Value)})
+        Assert.Equal({"AL1004", "4", "AL1004"}, Current())
         form.BindingNavigatorMovePreviousItem.PerformClick()
-        Assert.Equal({"BX2003", "3", "BX2003"}, {form.Original_IDTextBox.Text, form.BindingNavigatorPositionItem.Text, CStr(form.DemoPREDDataGridView.CurrentRow.Cells(0).Value)})
+        Assert.Equal({"BX2003", "3", "BX2003"}, Current())
         form.BindingNavigatorMoveFirstItem.PerformClick()
-        Assert.Equal({"AL1001", "1", "AL1001"}, {form.Original_IDTextBox.Text, form.BindingNavigatorPositionItem.Text, CStr(form.DemoPREDDataGridView.CurrentRow.Cells(0).Value)})
+        Assert.Equal({"AL1001", "1", "AL1001"}, Current())
         form.BindingNavigatorPositionItem.Text = "2"
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.BindingNavigatorPositionItem.TextBox, {New KeyEventArgs(Keys.Enter)})
-        Assert.Equal({"AL1002", "2", "AL1002"}, {form.Original_IDTextBox.Text, form.BindingNavigatorPositionItem.Text, CStr(form.DemoPREDDataGridView.CurrentRow.Cells(0).Value)})
+        Assert.Equal({"AL1002", "2", "AL1002"}, Current())
     End Sub
 
     Private Function FindIds(originalId As String, family As String, chromosome As String, frequency As String, gene As String) As String()
@@ -170,7 +175,7 @@ Public Class Form1Tests
     Public Sub DeletedRecordIsGoneFromTheDatabase()
         form.BindingNavigatorMoveNextItem.PerformClick()
         form.BindingNavigatorDeleteItem.PerformClick()
-        Assert.Equal({"BX2003", "BX2003"}, {form.Original_IDTextBox.Text, CStr(form.DemoPREDDataGridView.CurrentRow.Cells(0).Value)})
+        Assert.Equal({"BX2003", "2", "BX2003"}, Current())
         form.DemoPREDBindingNavigatorSaveItem.PerformClick()
         Assert.Equal({"AL1001", "AL1004", "BX2003"}, Stored("[Original ID]"))
     End Sub
