@@ -13,8 +13,12 @@ Public Class Form1
         End If
         ' Validate (with WriteValue) and EndEdit first push the focused control and the current row
         ' into the table. Without them, Update misses the last edit.
-        Me.DemoPREDBindingSource.EndEdit()
-        Me.DemoPREDTableAdapter.Update(Me.DemoPREDDataSet.demoPRED)
+        Try
+            Me.DemoPREDBindingSource.EndEdit()
+            Me.DemoPREDTableAdapter.Update(Me.DemoPREDDataSet.demoPRED)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
 
     End Sub
 

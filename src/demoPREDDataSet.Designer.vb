@@ -1426,8 +1426,9 @@ Namespace demoPREDDataSetTableAdapters
         End Function
         
         Public Overridable Function Find(ByVal dataTable As demoPREDDataSet.demoPREDDataTable, ByVal Original_ID As String, ByVal Type As String, ByVal Element As String, ByVal Family As String, ByVal Chromosome As String, ByVal Locus As String, ByVal Accesion As String, ByVal Frequency As String, ByVal Gene As String) As Integer
-            Dim adapter As Global.System.Data.Common.DbDataAdapter = Me.CreateAdapter(Me.Factory, SelectText & " WHERE [Original ID] LIKE ? AND Type LIKE ? AND Element LIKE ? AND Family LIKE ? AND Chromosome LIKE ? AND Locus LIKE ? AND Accesion LIKE ? AND Frequency LIKE ? AND Gene LIKE ?")
-            For Each value As String In New String() {Original_ID, Type, Element, Family, Chromosome, Locus, Accesion, Frequency, Gene}
+            'A column left at "%" matches a record with no value in it too, so each nullable column's value is given twice.
+            Dim adapter As Global.System.Data.Common.DbDataAdapter = Me.CreateAdapter(Me.Factory, SelectText & " WHERE [Original ID] LIKE ? AND (Type LIKE ? OR ? = '%' AND Type IS NULL) AND (Element LIKE ? OR ? = '%' AND Element IS NULL) AND (Family LIKE ? OR ? = '%' AND Family IS NULL) AND (Chromosome LIKE ? OR ? = '%' AND Chromosome IS NULL) AND (Locus LIKE ? OR ? = '%' AND Locus IS NULL) AND (Accesion LIKE ? OR ? = '%' AND Accesion IS NULL) AND (Frequency LIKE ? OR ? = '%' AND Frequency IS NULL) AND (Gene LIKE ? OR ? = '%' AND Gene IS NULL)")
+            For Each value As String In New String() {Original_ID, Type, Type, Element, Element, Family, Family, Chromosome, Chromosome, Locus, Locus, Accesion, Accesion, Frequency, Frequency, Gene, Gene}
                 Dim parameter As Global.System.Data.Common.DbParameter = adapter.SelectCommand.CreateParameter
                 parameter.Value = value
                 adapter.SelectCommand.Parameters.Add(parameter)

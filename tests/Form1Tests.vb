@@ -107,7 +107,8 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub FindNarrowsByTheListsAndBoxesTogether()
-        Assert.Equal({"AL1001", "AL1002", "BX2003", "AL1004"}, FindIds("", "ALL", "ALL", "ALL", ""))
+        Execute("INSERT INTO demoPRED ([Original ID], Type, Element) VALUES (?, ?, ?)", "CX3005", "SINE", "Alu")
+        Assert.Equal({"AL1001", "AL1002", "BX2003", "AL1004", "CX3005"}, FindIds("", "ALL", "ALL", "ALL", ""))
         Assert.Equal({"AL1004"}, FindIds("", "Ya5", "Chr2", "ALL", ""))
         Assert.Equal("AL1004", form.Original_IDTextBox.Text)
         Assert.Equal({"AL1001", "AL1002", "AL1004"}, FindIds("AL%", "ALL", "ALL", "ALL", ""))
@@ -128,9 +129,8 @@ Public Class Form1Tests
         Assert.Equal("of 4", form.BindingNavigatorCountItem.Text)
     End Sub
 
-    <Fact>
-    Public Sub FindShowsADatabaseErrorInAMessageBox()
-        Execute("DROP TABLE demoPRED")
+    ' Clicks the item and tells whether a message box came up; it closes the box.
+    Private Function ShowsAMessage(item As ToolStripItem) As Boolean
         Dim shown As Boolean = False
         Dim closer As New Timer With {.Interval = 200}
         AddHandler closer.Tick, Sub()
@@ -141,9 +141,15 @@ Public Class Form1Tests
                                     End If
                                 End Sub
         closer.Start()
-        form.ToolStripButton1.PerformClick()
+        item.PerformClick()
         closer.Dispose()
-        Assert.True(shown)
+        Return shown
+    End Function
+
+    <Fact>
+    Public Sub FindShowsADatabaseErrorInAMessageBox()
+        Execute("DROP TABLE demoPRED")
+        Assert.True(ShowsAMessage(form.ToolStripButton1))
     End Sub
 
     ' As a user does: the box gets the focus, then its text.
@@ -155,10 +161,13 @@ Public Class Form1Tests
     <Fact>
     Public Sub AddedRecordIsStoredWithNumbersAsNumbersAndEmptyBoxesAsNull()
         form.BindingNavigatorAddNewItem.PerformClick()
-        Fill(form.Original_IDTextBox, "CX3005")
+        Fill(form.Original_IDTextBox, "AL1001")
         Fill(form.Gene_positionTextBox, "")
         Fill(form.FamilyTextBox, "Yb8")
         Fill(form.TmTextBox, "62.5")
+        ' A key already taken is refused in a message box; the record can then take another and be saved.
+        Assert.True(ShowsAMessage(form.DemoPREDBindingNavigatorSaveItem))
+        Fill(form.Original_IDTextBox, "CX3005")
         form.DemoPREDBindingNavigatorSaveItem.PerformClick()
         Assert.Equal({"AL1001;Ya5;real;60.5;NULL", "AL1002;Yb8;real;58;NULL", "AL1004;Ya5;real;59;NULL", "BX2003;Ya5a2;real;61;NULL", "CX3005;Yb8;real;62.5;NULL"},
                      Stored("[Original ID], Family, typeof(Tm), Tm, [Gene position]"))
