@@ -5,15 +5,15 @@ Public Class Form1
 
     Private Sub DemoPREDBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DemoPREDBindingNavigatorSaveItem.Click
         Me.Validate()
-        ' Mono's Validate is a stub, so the focused control's bindings are written here as well.
-        If OnMono AndAlso Me.ActiveControl IsNot Nothing Then
-            For Each binding As Binding In Me.ActiveControl.DataBindings
-                binding.WriteValue()
-            Next
-        End If
-        ' Validate (with WriteValue) and EndEdit first push the focused control and the current row
-        ' into the table. Without them, Update misses the last edit.
         Try
+            ' Mono's Validate is a stub, so the focused control's bindings are written here as well.
+            If OnMono AndAlso Me.ActiveControl IsNot Nothing Then
+                For Each binding As Binding In Me.ActiveControl.DataBindings
+                    binding.WriteValue()
+                Next
+            End If
+            ' Validate (with WriteValue) and EndEdit first push the focused control and the current row
+            ' into the table. Without them, Update misses the last edit.
             Me.DemoPREDBindingSource.EndEdit()
             Me.DemoPREDTableAdapter.Update(Me.DemoPREDDataSet.demoPRED)
         Catch ex As Exception

@@ -132,17 +132,17 @@ Public Class Form1Tests
     ' Clicks the item and tells whether a message box came up; it closes the box.
     Private Function ShowsAMessage(item As ToolStripItem) As Boolean
         Dim shown As Boolean = False
-        Dim closer As New Timer With {.Interval = 200}
-        AddHandler closer.Tick, Sub()
-                                    Dim box = Application.OpenForms.Cast(Of Form)().Last()
-                                    If box IsNot form Then
-                                        shown = True
-                                        box.Close()
-                                    End If
-                                End Sub
-        closer.Start()
-        item.PerformClick()
-        closer.Dispose()
+        Using closer As New Timer With {.Interval = 200}
+            AddHandler closer.Tick, Sub()
+                                        Dim box = Application.OpenForms.Cast(Of Form)().Last()
+                                        If box IsNot form Then
+                                            shown = True
+                                            box.Close()
+                                        End If
+                                    End Sub
+            closer.Start()
+            item.PerformClick()
+        End Using
         Return shown
     End Function
 
@@ -175,9 +175,13 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub EditStillInTheFocusedBoxIsStored()
+        ' A number that cannot be read is shown in a message box, and the record can then be mended and saved.
+        Fill(form.TmTextBox, "abc")
+        Assert.True(ShowsAMessage(form.DemoPREDBindingNavigatorSaveItem))
+        Fill(form.TmTextBox, "60")
         Fill(form.LocusTextBox, "1p35")
         form.DemoPREDBindingNavigatorSaveItem.PerformClick()
-        Assert.Equal({"AL1001;1p35", "AL1002;2q11", "AL1004;2p13", "BX2003;3p21"}, Stored("[Original ID], Locus"))
+        Assert.Equal({"AL1001;1p35;60", "AL1002;2q11;58", "AL1004;2p13;59", "BX2003;3p21;61"}, Stored("[Original ID], Locus, Tm"))
     End Sub
 
     <Fact>
